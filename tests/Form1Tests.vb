@@ -20,4 +20,40 @@ Public Class Form1Tests
         form.BeendenToolStripMenuItem.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub SearchesShowExactlyThatPartnersAndThatDocumentsRecords()
+        Dim partner = "P" & Date.Now.Ticks, dokument = "D" & Date.Now.Ticks
+        Insert(partner, dokument, "a@example.org")
+        Insert(partner, "E" & Date.Now.Ticks, "b@example.org")
+        Insert("Q" & Date.Now.Ticks, dokument, "c@example.org")
+        Using form As New Form1()
+            form.Show()
+            form.tstxtParnternr.Text = partner
+            form.tsbtnSearchPartner.PerformClick()
+            Assert.Equal({"a@example.org", "b@example.org"}, EMails(form))
+            form.tstxtDokumentid.Text = dokument
+            form.tsbtnSearchDokument.PerformClick()
+            Assert.Equal({"a@example.org", "c@example.org"}, EMails(form))
+            form.tstxtDokumentid.Text = ""
+            form.tsbtnSearchDokument.PerformClick()
+            Assert.Empty(EMails(form))
+        End Using
+    End Sub
+
+    Private Shared Sub Insert(partnernr As String, dokumentId As String, eMail As String)
+        Using connection As New MySqlConnection(ConfigurationManager.ConnectionStrings("PluginEMail").ConnectionString)
+            connection.Open()
+            Dim command As New MySqlCommand("INSERT INTO ErklaerungEMail (Partnernr, DokumentID, EMail) VALUES (@Partnernr, @DokumentID, @EMail)", connection)
+            command.Parameters.AddWithValue("@Partnernr", partnernr)
+            command.Parameters.AddWithValue("@DokumentID", dokumentId)
+            command.Parameters.AddWithValue("@EMail", eMail)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function EMails(form As Form1) As String()
+        Return (From row As DataGridViewRow In form.C1Daten.Rows Where Not row.IsNewRow
+                Select eMail = CStr(row.Cells("EMail").Value) Order By eMail).ToArray()
+    End Function
 End Class
