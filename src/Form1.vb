@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class Form1
 
-    Private Adapter As MySqlDataAdapter
+    Private WithEvents Adapter As MySqlDataAdapter
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Mono lays ToolStripTextBoxes out as wide as their text: keep the designer's 100 px.
@@ -27,8 +27,18 @@ Public Class Form1
         Adapter = New MySqlDataAdapter("SELECT * FROM ErklaerungEMail WHERE " & spalte & " = @Wert",
                                        ConfigurationManager.ConnectionStrings("PluginEMail").ConnectionString)
         Adapter.SelectCommand.Parameters.AddWithValue("@Wert", wert)
+        Dim builder As New MySqlCommandBuilder(Adapter)
         Dim daten As New DataTable()
         Adapter.Fill(daten)
         C1Daten.DataSource = daten
+    End Sub
+
+    Private Sub C1Daten_AfterUpdate(sender As Object, e As EventArgs) Handles C1Daten.AfterUpdate, C1Daten.AfterInsert
+        Adapter.Update(C1Daten.DataSource)
+    End Sub
+
+    ' A new row keeps the key the database gave it, so that later corrections to it are saved.
+    Private Sub Adapter_RowUpdated(sender As Object, e As MySqlRowUpdatedEventArgs) Handles Adapter.RowUpdated
+        If e.StatementType = StatementType.Insert Then e.Row("ID") = e.Command.LastInsertedId
     End Sub
 End Class

@@ -1,5 +1,7 @@
 ' Stand-in for the C1TrueDBGrid grid control, which no registry serves: a DataGridView that shows
 ' and edits the rows bound to it, with only the members Form1 uses. It deletes no rows.
+' It fills itself from the bound DataTable and writes the user's changes back to it: Mono's
+' bound DataGridView loses the rows a user adds.
 Namespace Global.C1.Win.C1TrueDBGrid
     Public Enum TabActionEnum
         ColumnNavigation
@@ -7,6 +9,9 @@ Namespace Global.C1.Win.C1TrueDBGrid
 
     Public Class C1TrueDBGrid
         Inherits DataGridView
+
+        Public Event AfterInsert As EventHandler
+        Public Event AfterUpdate As EventHandler
 
         Public Property AlternatingRows As Boolean
         Public Property FetchRowStyles As Boolean
@@ -18,6 +23,9 @@ Namespace Global.C1.Win.C1TrueDBGrid
         Public Property PropBag As String
         Public Property RecordSelectorWidth As Integer
         Public Property TabAction As TabActionEnum
+
+        Private Table As DataTable
+        Private EditedRow As DataGridViewRow
 
         Public Sub New()
             AllowUserToDeleteRows = False
@@ -31,6 +39,45 @@ Namespace Global.C1.Win.C1TrueDBGrid
                 AllowUserToAddRows = value
             End Set
         End Property
+
+        Public Shadows Property DataSource As Object
+            Get
+                Return Table
+            End Get
+            Set(value As Object)
+                Table = Nothing
+                Rows.Clear()
+                Columns.Clear()
+                For Each column As DataColumn In value.Columns
+                    Columns(Columns.Add(column.ColumnName, column.ColumnName)).ValueType = column.DataType
+                Next
+                For Each row As DataRow In value.Rows
+                    Rows(Rows.Add(row.ItemArray)).Tag = row
+                Next
+                Table = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            If Table Is Nothing Then Return
+            EditedRow = Rows(e.RowIndex)
+            If EditedRow.Tag IsNot Nothing Then EditedRow.Tag(e.ColumnIndex) = If(EditedRow.Cells(e.ColumnIndex).Value, DBNull.Value)
+        End Sub
+
+        ' The row the user leaves is committed; a new one is added to the table with all its cells.
+        Protected Overrides Sub OnRowEnter(e As DataGridViewCellEventArgs)
+            MyBase.OnRowEnter(e)
+            Dim edited = EditedRow
+            If edited Is Nothing OrElse edited.Index = e.RowIndex Then Return
+            EditedRow = Nothing
+            If edited.Tag IsNot Nothing Then
+                RaiseEvent AfterUpdate(Me, EventArgs.Empty)
+            Else
+                edited.Tag = Table.Rows.Add((From cell As DataGridViewCell In edited.Cells Select If(cell.Value, DBNull.Value)).ToArray())
+                RaiseEvent AfterInsert(Me, EventArgs.Empty)
+            End If
+        End Sub
     End Class
 
     Public Class PreviewInfo

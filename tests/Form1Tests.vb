@@ -41,6 +41,29 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CorrectedCellAndNewRowAreSaved()
+        Dim partner = "P" & Date.Now.Ticks
+        Insert(partner, "D1", "alt@example.org")
+        Using form As New Form1()
+            form.Show()
+            form.tstxtParnternr.Text = partner
+            form.tsbtnSearchPartner.PerformClick()
+            Dim grid = form.C1Daten, added = grid.NewRowIndex
+            Type(grid, 0, "EMail", "neu@example.org")
+            Type(grid, added, "Partnernr", partner)
+            Type(grid, added, "EMail", "neue@example.org")
+            Type(grid, grid.NewRowIndex, "Partnernr", partner)
+            grid.CurrentCell = grid.Rows(0).Cells(0)
+        End Using
+        Using form As New Form1()
+            form.Show()
+            form.tstxtParnternr.Text = partner
+            form.tsbtnSearchPartner.PerformClick()
+            Assert.Equal({"", "neu@example.org", "neue@example.org"}, EMails(form))
+        End Using
+    End Sub
+
     Private Shared Sub Insert(partnernr As String, dokumentId As String, eMail As String)
         Using connection As New MySqlConnection(ConfigurationManager.ConnectionStrings("PluginEMail").ConnectionString)
             connection.Open()
@@ -52,8 +75,14 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    Private Shared Sub Type(grid As DataGridView, row As Integer, column As String, text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
     Private Shared Function EMails(form As Form1) As String()
         Return (From row As DataGridViewRow In form.C1Daten.Rows Where Not row.IsNewRow
-                Select eMail = CStr(row.Cells("EMail").Value) Order By eMail).ToArray()
+                Select eMail = Convert.ToString(row.Cells("EMail").Value) Order By eMail).ToArray()
     End Function
 End Class
