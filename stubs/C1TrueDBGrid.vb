@@ -46,6 +46,7 @@ Namespace Global.C1.Win.C1TrueDBGrid
             End Get
             Set(value As Object)
                 Table = Nothing
+                EditedRow = Nothing
                 Rows.Clear()
                 Columns.Clear()
                 For Each column As DataColumn In value.Columns
