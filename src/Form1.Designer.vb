@@ -28,7 +28,7 @@ Partial Class Form1
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
-        Me.tstxtParnternr = New System.Windows.Forms.ToolStripTextBox()
+        Me.tstxtPartnernr = New System.Windows.Forms.ToolStripTextBox()
         Me.tsbtnSearchPartner = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
@@ -65,7 +65,7 @@ Partial Class Form1
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.tstxtParnternr, Me.tsbtnSearchPartner, Me.ToolStripSeparator1, Me.ToolStripLabel2, Me.tstxtDokumentid, Me.tsbtnSearchDokument})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.tstxtPartnernr, Me.tsbtnSearchPartner, Me.ToolStripSeparator1, Me.ToolStripLabel2, Me.tstxtDokumentid, Me.tsbtnSearchDokument})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(800, 25)
@@ -78,10 +78,10 @@ Partial Class Form1
         Me.ToolStripLabel1.Size = New System.Drawing.Size(56, 22)
         Me.ToolStripLabel1.Text = "Partnernr"
         '
-        'tstxtParnternr
+        'tstxtPartnernr
         '
-        Me.tstxtParnternr.Name = "tstxtParnternr"
-        Me.tstxtParnternr.Size = New System.Drawing.Size(100, 25)
+        Me.tstxtPartnernr.Name = "tstxtPartnernr"
+        Me.tstxtPartnernr.Size = New System.Drawing.Size(100, 25)
         '
         'tsbtnSearchPartner
         '
@@ -172,7 +172,7 @@ Partial Class Form1
     Friend WithEvents BeendenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStrip1 As ToolStrip
     Friend WithEvents ToolStripLabel1 As ToolStripLabel
-    Friend WithEvents tstxtParnternr As ToolStripTextBox
+    Friend WithEvents tstxtPartnernr As ToolStripTextBox
     Friend WithEvents tsbtnSearchPartner As ToolStripButton
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents ToolStripLabel2 As ToolStripLabel

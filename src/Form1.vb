@@ -7,7 +7,7 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Mono lays ToolStripTextBoxes out as wide as their text: keep the designer's 100 px.
-        tstxtParnternr.Control.MinimumSize = New Size(100, 0)
+        tstxtPartnernr.Control.MinimumSize = New Size(100, 0)
         tstxtDokumentid.Control.MinimumSize = New Size(100, 0)
     End Sub
 
@@ -16,7 +16,7 @@ Public Class Form1
     End Sub
 
     Private Sub tsbtnSearchPartner_Click(sender As Object, e As EventArgs) Handles tsbtnSearchPartner.Click
-        Suchen("Partnernr", tstxtParnternr.Text)
+        Suchen("Partnernr", tstxtPartnernr.Text)
     End Sub
 
     Private Sub tsbtnSearchDokument_Click(sender As Object, e As EventArgs) Handles tsbtnSearchDokument.Click

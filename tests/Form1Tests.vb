@@ -8,7 +8,7 @@ Public Class Form1Tests
             Assert.Equal("Erklärung E-Mail - Nachführen", form.Text)
             Assert.True(form.MenuStrip1.Visible AndAlso form.ToolStrip1.Visible AndAlso form.C1Daten.Visible)
             Assert.True(form.tsbtnSearchPartner.Visible AndAlso form.tsbtnSearchDokument.Visible)
-            Assert.Equal(100, form.tstxtParnternr.Width)
+            Assert.Equal(100, form.tstxtPartnernr.Width)
             Assert.Equal(100, form.tstxtDokumentid.Width)
         End Using
     End Sub
@@ -29,7 +29,7 @@ Public Class Form1Tests
         Insert("Q" & Date.Now.Ticks, dokument, "c@example.org")
         Using form As New Form1()
             form.Show()
-            form.tstxtParnternr.Text = partner
+            form.tstxtPartnernr.Text = partner
             form.tsbtnSearchPartner.PerformClick()
             Assert.Equal({"a@example.org", "b@example.org"}, EMails(form))
             form.tstxtDokumentid.Text = dokument
@@ -47,7 +47,7 @@ Public Class Form1Tests
         Insert(partner, "D1", "alt@example.org")
         Using form As New Form1()
             form.Show()
-            form.tstxtParnternr.Text = partner
+            form.tstxtPartnernr.Text = partner
             form.tsbtnSearchPartner.PerformClick()
             Dim grid = form.C1Daten, added = grid.NewRowIndex
             Type(grid, 0, "EMail", "neu@example.org")
@@ -58,7 +58,7 @@ Public Class Form1Tests
         End Using
         Using form As New Form1()
             form.Show()
-            form.tstxtParnternr.Text = partner
+            form.tstxtPartnernr.Text = partner
             form.tsbtnSearchPartner.PerformClick()
             Assert.Equal({"", "neu@example.org", "neue@example.org"}, EMails(form))
         End Using
